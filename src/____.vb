@@ -1,0 +1,130 @@
+Partial Public Class 资料_直查
+    Inherits System.Windows.Forms.UserControl
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser6 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser5 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents TextBox95 As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents TextBox94 As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents TextBox93 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox97 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox96 As System.Windows.Forms.TextBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents TextBox99 As System.Windows.Forms.TextBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents TextBox98 As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents TextBox100 As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents TextBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents TextBox106 As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents TextBox105 As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
+    Friend WithEvents WebBrowser7 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents TextBox107 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents WebBrowser8 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+
+    Private Sub 资料_直查_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The input starts with a placeholder number and the target label starts as empty.
+        Me.QQ录入.Text = "123456789"
+        Me.Label1.Text = "目标：无"
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.启动异步操作()
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        ' If the loaded page contains this exact link markup, no scrolling is done. Otherwise the
+        ' view jumps to the flash_ID element.
+        Dim strKeyWork As String = "<a class=""show_link"" id=""detail_ID_1"" href=""javascript:Go_url(urls['detail_ID']);"">点击查看形象详情</a>"
+        If DirectCast(sender, WebBrowser).DocumentText.Contains(strKeyWork) Then
+            DirectCast(sender, WebBrowser).DocumentText.Replace("链接", "")
+        Else
+            ' The page must contain an element with id flash_ID, because GetElementById returns
+            ' Nothing when it is absent.
+            DirectCast(sender, WebBrowser).Document.GetElementById("flash_ID").ScrollIntoView(True)
+        End If
+    End Sub
+
+#Region "异步处理"
+
+    ''' <summary>
+    ''' This runs on a thread-pool thread, not the UI thread.
+    ''' </summary>
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' Val reads only the leading numeric part of the text and gives 0 when there is none, so
+        ' "12345abc" becomes 12345 and an empty box becomes 0. CLng then rounds any fraction.
+        S_查询(CLng(Val(QQ录入.Text)))
+    End Sub
+
+    ''' <summary>
+    ''' When the lookup is started from the UI thread, this handler runs on the UI thread, so Label1
+    ''' can be updated here.
+    ''' </summary>
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+
+        ' Error is checked first because a failed DoWork ends up here with e.Error set. Only when
+        ' it is Nothing is the run treated as cancelled or finished.
+        If e.Error IsNot Nothing Then
+            MsgBox("Error: " & e.Error.Message)
+        ElseIf e.Cancelled Then
+            Label1.Text = "目标：" & QQ号码 & "  取消查询"
+        Else
+
+            Label1.Text = "目标：" & QQ号码 & "  开启网页提取模式"
+            Label1.Text = "目标：" & QQ号码 & "  查询完毕"
+            MessageBox.Show(Label1.Text)
+        End If
+
+    End Sub
+
+    Public Sub 启动异步操作()
+        ' RunWorkerAsync throws InvalidOperationException if the worker is already running, so a
+        ' second click while a lookup is in progress only shows a message and returns.
+        If BackgroundWorker1.IsBusy Then
+            MessageBox.Show("正在查询，请稍后。。。")
+            Exit Sub
+        Else
+            CheckForIllegalCrossThreadCalls = False
+            BackgroundWorker1.RunWorkerAsync()
+        End If
+    End Sub
+
+#End Region
+
+End Class
