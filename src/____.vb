@@ -57,6 +57,10 @@ Partial Public Class 资料_直查
     Friend WithEvents Label117 As System.Windows.Forms.Label
     Friend WithEvents Label116 As System.Windows.Forms.Label
     Friend WithEvents Label118 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' The target number, set by S_查询 and read by every address and label.
+    ''' </summary>
+    Dim QQ号码 As Int64
 
     Private Sub 资料_直查_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The input starts with a placeholder number and the target label starts as empty.
