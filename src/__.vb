@@ -181,8 +181,8 @@ Partial Public Class 资料_直查
 
                         Me.TextBox4.Text = 修正CDATA(doc.GetElementsByTagName("age")(0).InnerText)
                         Me.TextBox5.Text = 修正CDATA(doc.GetElementsByTagName("birthday")(0).InnerText)
-                        Me.TextBox6.Text = 修正CDATA(doc.GetElementsByTagName("province")(0).InnerText)
-                        Me.TextBox7.Text = 修正CDATA(doc.GetElementsByTagName("city")(0).InnerText)
+                        Me.TextBox6.Text = 修正CDATA(doc.GetElementsByTagName("city")(0).InnerText)
+                        Me.TextBox7.Text = 修正CDATA(doc.GetElementsByTagName("province")(0).InnerText)
                         Me.TextBox8.Text = 修正CDATA(doc.GetElementsByTagName("spacename")(0).InnerText)
                         Me.TextBox9.Text = 修正CDATA(doc.GetElementsByTagName("desc")(0).InnerText)
                         ' CInt throws on non-numeric text. Enum.GetName returns Nothing for a
