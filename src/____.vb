@@ -1,3 +1,5 @@
+Imports MIVAFEN.WELVOTIA.模块.网络
+
 Partial Public Class 资料_直查
     Inherits System.Windows.Forms.UserControl
     Friend WithEvents Label102 As System.Windows.Forms.Label
@@ -83,6 +85,40 @@ Partial Public Class 资料_直查
             ' Nothing when it is absent.
             DirectCast(sender, WebBrowser).Document.GetElementById("flash_ID").ScrollIntoView(True)
         End If
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' 清空: the boxes, the lists and the pictures that a lookup filled, and the target label as at load.
+        Call 初始化控件(Me)
+        For Each 列表 As ListView In New ListView() {ListView1, ListView2, ListView3, ListView4, ListView5, ListView6, ListView7}
+            列表.Clear()
+        Next
+        For Each 图片 As WebBrowser In New WebBrowser() {WebBrowser1, WebBrowser2, WebBrowser3, WebBrowser4, WebBrowser5, WebBrowser6, WebBrowser7, WebBrowser8}
+            图片.Navigate("about:blank")
+        Next
+        Me.Label1.Text = "目标：无"
+    End Sub
+
+    Private Sub 网站_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button3.Click, Button7.Click, Button9.Click, Button4.Click, Button6.Click, Button8.Click, Button12.Click
+        ' Opens the number's page on the button's site in the user's browser.
+        Dim 地址 As String = 网页地址.QQ空间_网页
+        Select Case True
+            Case sender Is Button3 : 地址 = 网页地址.Q吧用户资料_网页
+            Case sender Is Button7 : 地址 = 网页地址.QQ论坛用户资料_网页
+            Case sender Is Button9 : 地址 = 网页地址.滔滔_空间_网页
+            Case sender Is Button4 : 地址 = 网页地址.QQ相册_网页
+            Case sender Is Button6 : 地址 = 网页地址.QQ书签_网页
+            Case sender Is Button8 : 地址 = 网页地址.拍拍用户资料_网页
+            Case sender Is Button12 : 地址 = 网页地址.QQVideo用户资料_网页
+        End Select
+        Process.Start(String.Format(地址, CLng(Val(QQ录入.Text))))
+    End Sub
+
+    Private Sub WebBrowser5_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser5.DocumentCompleted, WebBrowser6.DocumentCompleted
+        ' The forum avatar and level picture: the loaded picture is brought into view. A blank page
+        ' has none.
+        Dim 图片s As HtmlElementCollection = DirectCast(sender, WebBrowser).Document.Images
+        If 图片s.Count > 0 Then 图片s(0).ScrollIntoView(True)
     End Sub
 
 #Region "异步处理"
