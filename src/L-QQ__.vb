@@ -7,10 +7,11 @@ Public Class L_QQ相关
           "http://wpa.qq.com/pa?p=1:" & qqNo & ":3"), HttpWebRequest)
         hr.Timeout = 30000
         hr.Headers.Set("Pragma", "no-cache")
-        Dim hres As WebResponse = hr.GetResponse()
-        ' The account counts as online only when the final address after any redirect ends with
-        ' the online image name.
-        Return hres.ResponseUri.PathAndQuery.EndsWith("rtx_online.gif")
+        Using hres As WebResponse = hr.GetResponse()
+            ' The account counts as online only when the final address after any redirect ends with
+            ' the online image name.
+            Return hres.ResponseUri.PathAndQuery.EndsWith("rtx_online.gif")
+        End Using
 
     End Function
     Dim D() As Byte

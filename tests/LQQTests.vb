@@ -31,6 +31,7 @@ Public Class LQQTests
         StandIn.启动()
         Assert.True(New L_QQ相关().获取QQ是否在线("10001"))
         Assert.False(New L_QQ相关().获取QQ是否在线("10002"))
+        Assert.False(New L_QQ相关().获取QQ是否在线("55555"))
     End Sub
 
 End Class
