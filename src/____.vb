@@ -111,7 +111,13 @@ Partial Public Class 资料_直查
             Case sender Is Button8 : 地址 = 网页地址.拍拍用户资料_网页
             Case sender Is Button12 : 地址 = 网页地址.QQVideo用户资料_网页
         End Select
-        Process.Start(String.Format(地址, CLng(Val(QQ录入.Text))))
+        地址 = String.Format(地址, CLng(Val(QQ录入.Text)))
+        Try
+            Process.Start(地址)
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono cannot open an address through the shell; the desktop's opener can.
+            Process.Start("xdg-open", 地址)
+        End Try
     End Sub
 
     Private Sub WebBrowser5_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser5.DocumentCompleted, WebBrowser6.DocumentCompleted

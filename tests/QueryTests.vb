@@ -80,12 +80,34 @@ Public Class QueryTests
     End Sub
 
     <Fact>
-    Public Sub 网站_button_hands_the_page_to_the_shell()
-        ' Windows opens the page in the browser; Mono 6.8 cannot open an address and throws.
-        Dim 窗 As New Form1
-        窗.Show()
-        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() 窗.资料_直查1.Button8.PerformClick())
-        窗.Close()
+    Public Sub 网站_buttons_open_the_page_through_the_desktop_opener()
+        ' xdg-open hands the address to the command in BROWSER; this one records it.
+        Dim 目录 As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(目录)
+        Dim 脚本 As String = IO.Path.Combine(目录, "browser.sh")
+        Dim 记录 As String = IO.Path.Combine(目录, "opened.txt")
+        IO.File.WriteAllText(脚本, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & 记录 & "'" & vbLf)
+        Process.Start("chmod", "+x '" & 脚本 & "'").WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", 脚本)
+        Try
+            Dim 窗 As New Form1
+            窗.Show()
+            窗.资料_直查1.QQ录入.Text = "10001"
+            窗.资料_直查1.Button8.PerformClick()
+            窗.资料_直查1.Button2.PerformClick()
+            Dim 期限 As Date = Now.AddSeconds(10)
+            Dim 所记 As String = ""
+            Do Until 所记.Contains("http://shop1.paipai.com/10001/profile.shtml") AndAlso 所记.Contains("http://user.qzone.qq.com/10001") OrElse Now > 期限
+                Threading.Thread.Sleep(100)
+                If IO.File.Exists(记录) Then 所记 = IO.File.ReadAllText(记录)
+            Loop
+            Assert.Contains("http://shop1.paipai.com/10001/profile.shtml", 所记)
+            Assert.Contains("http://user.qzone.qq.com/10001", 所记)
+            Assert.False(窗.IsDisposed)
+            窗.Close()
+        Finally
+            Environment.SetEnvironmentVariable("BROWSER", Nothing)
+        End Try
     End Sub
 
 End Class
