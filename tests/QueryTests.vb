@@ -95,14 +95,14 @@ Public Class QueryTests
             窗.资料_直查1.QQ录入.Text = "10001"
             窗.资料_直查1.Button8.PerformClick()
             窗.资料_直查1.Button2.PerformClick()
+            Dim 地址s() As String = {"http://shop1.paipai.com/10001/profile.shtml", "http://user.qzone.qq.com/10001"}
             Dim 期限 As Date = Now.AddSeconds(10)
             Dim 所记 As String = ""
-            Do Until 所记.Contains("http://shop1.paipai.com/10001/profile.shtml") AndAlso 所记.Contains("http://user.qzone.qq.com/10001") OrElse Now > 期限
+            Do Until 地址s.All(AddressOf 所记.Contains) OrElse Now > 期限
                 Threading.Thread.Sleep(100)
                 If IO.File.Exists(记录) Then 所记 = IO.File.ReadAllText(记录)
             Loop
-            Assert.Contains("http://shop1.paipai.com/10001/profile.shtml", 所记)
-            Assert.Contains("http://user.qzone.qq.com/10001", 所记)
+            Assert.All(地址s, Sub(a) Assert.Contains(a, 所记))
             Assert.False(窗.IsDisposed)
             窗.Close()
         Finally
