@@ -479,12 +479,14 @@ Partial Public Class 资料_直查
                 '------------------------------------------------------------------------空间信息
                 If True Then
                     Dim 页面 As String = 获取网页代码(String.Format("http://mng.qbar.qq.com/cgi-bin/cafe_ustat_cgi_view.cgi?uin={0}", QQ号码))
-                    ' Indices 1, 3 and 4 must exist after splitting on commas. A reply with fewer
-                    ' than five pieces throws.
+                    ' Indices 1, 3 and 4 are read after splitting on commas. A reply with fewer
+                    ' than five pieces, such as one without statistics, leaves the three boxes empty.
                     Dim 文章数() As String = 获取指定段中的字符串(页面, ":[{", "}]}", True).Split(",")
-                    Me.TextBox49.Text = 文章数(1).Split(":")(1).ToString        '精华数
-                    Me.TextBox50.Text = 文章数(3).Split(":")(1).ToString        '发帖数
-                    Me.TextBox51.Text = 文章数(4).Split(":")(1).ToString        '回复数
+                    If 文章数.Length > 4 Then
+                        Me.TextBox49.Text = 文章数(1).Split(":")(1).ToString        '精华数
+                        Me.TextBox50.Text = 文章数(3).Split(":")(1).ToString        '发帖数
+                        Me.TextBox51.Text = 文章数(4).Split(":")(1).ToString        '回复数
+                    End If
 
                 End If
 

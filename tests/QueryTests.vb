@@ -51,7 +51,7 @@ Public Class QueryTests
         Assert.Equal({"访问受限", "访问受限", "", "访问受限", "访问受限"}, {行(控件.ListView3), 行(控件.ListView4), 行(控件.ListView5), 行(控件.ListView6), 行(控件.ListView7)})
         ' A number the services do not know: the space sections are skipped, and the lookup runs to its last section.
         Assert.Equal(0L, 控件.S_查询(99999))
-        Assert.Equal({"该空间未开通", "无此用户资料", "未开通", "未开通", "0"}, 框(控件, 54, 52, 64, 107, 49))
+        Assert.Equal({"该空间未开通", "无此用户资料", "未开通", "未开通", ""}, 框(控件, 54, 52, 64, 107, 49))
         Assert.Equal("目标：""99999""  正在查询→滔滔", 控件.Label1.Text)
     End Sub
 

@@ -104,7 +104,7 @@ Public Module Server
                         吧.@nickname, 号码, 吧.@sex, 吧.@birthday, 吧.@city))
             Case "mng.qbar.qq.com/cgi-bin/cafe_ustat_cgi_view.cgi"
                 Dim 吧 As XElement = 帐号?.Element("qbar")
-                页面 = String.Format("{{""uin"":{0},""list"":[{{""uin"":{0},""s"":{1},""f"":0,""o"":{2},""ol"":{3}}}]}}", 号码, 数(吧, "score"), 数(吧, "active"), 数(吧, "level"))
+                页面 = If(吧 Is Nothing, "{""uin"":" & 号码 & ",""list"":[]}", String.Format("{{""uin"":{0},""list"":[{{""uin"":{0},""s"":{1},""f"":0,""o"":{2},""ol"":{3}}}]}}", 号码, 数(吧, "score"), 数(吧, "active"), 数(吧, "level")))
             Case "shop1.paipai.com/" & 号码 & "/credit.shtml"
                 页面 = 拍拍信用(帐号?.Element("paipai"))
             Case "shop1.paipai.com/" & 号码 & "/profile.shtml"
