@@ -432,11 +432,14 @@ Partial Public Class 资料_直查
                     Me.TextBox20.Text = 读取网内(网页代码, "> <font color=""#FF0000""><b>", "</b></font>", 1, 0, True)    '昵称
                     Me.TextBox21.Text = 读取网内(网页代码, "性　　别：</td>", "</td>", 44, 0, True)    '性别   1是男，2女
                     Me.TextBox22.Text = 读取网内(网页代码, "年　　龄：</td>", "</td>", 33, 0, True)     '年龄
-                    ' CInt throws when the extracted text is not numeric, which ends the lookup.
-                    ' An undefined number leaves the box empty.
-                    Me.TextBox23.Text = [Enum].GetName(GetType(枚举.论坛星座), CInt(读取网内(网页代码, "GetStar(", ");", 1, 0, True))) '星座
-                    Me.TextBox24.Text = [Enum].GetName(GetType(枚举.城市), CInt(读取网内(网页代码, "GetCityName(", ");", 1, 0, True)))          '城市
-                    Me.TextBox25.Text = [Enum].GetName(GetType(枚举.感情), CInt(读取网内(网页代码, "GetFeelingStatus(", ");", 1, 0, True)))          '感情
+                    ' Text that is not a number, such as the error text when the page lacks the
+                    ' script call, leaves the box empty. So does an undefined number.
+                    Dim 星座码 As String = 读取网内(网页代码, "GetStar(", ");", 1, 0, True)
+                    Dim 城市码 As String = 读取网内(网页代码, "GetCityName(", ");", 1, 0, True)
+                    Dim 感情码 As String = 读取网内(网页代码, "GetFeelingStatus(", ");", 1, 0, True)
+                    If IsNumeric(星座码) Then Me.TextBox23.Text = [Enum].GetName(GetType(枚举.论坛星座), CInt(星座码)) '星座
+                    If IsNumeric(城市码) Then Me.TextBox24.Text = [Enum].GetName(GetType(枚举.城市), CInt(城市码))          '城市
+                    If IsNumeric(感情码) Then Me.TextBox25.Text = [Enum].GetName(GetType(枚举.感情), CInt(感情码))          '感情
                     Me.TextBox26.Text = 读取网内(网页代码, "职　　业：</td>", "</td>", 44, 0, True)        '职业
                     Me.TextBox27.Text = 读取网内(网页代码, "论坛生日：", "</td>", 1, 0, True)         '论坛生日
                     Me.TextBox28.Text = 读取网内(网页代码, "上次登陆：", "</td>", 1, 0, True)         '上次登陆

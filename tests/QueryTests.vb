@@ -53,6 +53,10 @@ Public Class QueryTests
         Assert.Equal(0L, 控件.S_查询(99999))
         Assert.Equal({"该空间未开通", "无此用户资料", "未开通", "未开通", ""}, 框(控件, 54, 52, 64, 107, 49))
         Assert.Equal("目标：""99999""  正在查询→滔滔", 控件.Label1.Text)
+        ' A forum profile without the star, city and feeling calls: those boxes stay empty, and the lookup goes on.
+        Assert.Equal(0L, 控件.S_查询(10003))
+        Assert.Equal({"已开通", "论坛小红", "", "", ""}, 框(控件, 52, 20, 23, 24, 25))
+        Assert.Equal("目标：""10003""  正在查询→滔滔", 控件.Label1.Text)
     End Sub
 
     <Fact>

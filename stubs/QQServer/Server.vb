@@ -182,7 +182,7 @@ Public Module Server
             页.Append("<tr><td>" & 格(项(0), CInt(项(1)), 取(坛, 项(2)), "</td>") & "</tr>")
         Next
         页.Append("<tr><td>" & 格("个人文集：</td>", 27, 取(坛, "works"), "                    </font></td>") & "</tr>")
-        页.AppendFormat("<tr><td><script>GetStar({0});</script></td><td><script>GetCityName({1});</script></td><td><script>GetFeelingStatus({2});</script></td></tr>", 坛.@star, 坛.@city, 坛.@feeling)
+        If 坛.@star IsNot Nothing Then 页.AppendFormat("<tr><td><script>GetStar({0});</script></td><td><script>GetCityName({1});</script></td><td><script>GetFeelingStatus({2});</script></td></tr>", 坛.@star, 坛.@city, 坛.@feeling)
         页.AppendFormat("<tr><td><script>if(1){{document.write('{0}');}}</script></td></tr>", 坛.@sign)
         页.Append("<tr>" & 格("<td width=""559"" class=""rbgs""> <table width=""100%"" border=""0"" cellspacing=""5"">", 41, 取(坛, "desc"), vbLf & "                      </td>") & "</tr>")
         Return 页.Append("</table></body></html>").ToString
