@@ -185,11 +185,14 @@ Partial Public Class 资料_直查
                         Me.TextBox7.Text = 修正CDATA(doc.GetElementsByTagName("province")(0).InnerText)
                         Me.TextBox8.Text = 修正CDATA(doc.GetElementsByTagName("spacename")(0).InnerText)
                         Me.TextBox9.Text = 修正CDATA(doc.GetElementsByTagName("desc")(0).InnerText)
-                        ' CInt throws on non-numeric text. Enum.GetName returns Nothing for a
-                        ' number that has no member, which leaves the box empty.
-                        Me.TextBox10.Text = [Enum].GetName(GetType(枚举.空间婚否), CInt(修正CDATA(doc.GetElementsByTagName("marriage")(0).InnerText)))
-                        Me.TextBox11.Text = [Enum].GetName(GetType(枚举.空间星座), CInt(修正CDATA(doc.GetElementsByTagName("astro")(0).InnerText)))
-                        Me.TextBox12.Text = [Enum].GetName(GetType(枚举.空间血型), CInt(修正CDATA(doc.GetElementsByTagName("bloodtype")(0).InnerText)))
+                        ' An empty or non-numeric field leaves the box empty. Enum.GetName returns
+                        ' Nothing for a number that has no member, which does the same.
+                        Dim 婚否码 As String = 修正CDATA(doc.GetElementsByTagName("marriage")(0).InnerText)
+                        Dim 星座码 As String = 修正CDATA(doc.GetElementsByTagName("astro")(0).InnerText)
+                        Dim 血型码 As String = 修正CDATA(doc.GetElementsByTagName("bloodtype")(0).InnerText)
+                        If IsNumeric(婚否码) Then Me.TextBox10.Text = [Enum].GetName(GetType(枚举.空间婚否), CInt(婚否码))
+                        If IsNumeric(星座码) Then Me.TextBox11.Text = [Enum].GetName(GetType(枚举.空间星座), CInt(星座码))
+                        If IsNumeric(血型码) Then Me.TextBox12.Text = [Enum].GetName(GetType(枚举.空间血型), CInt(血型码))
                     End If
                 End If
                 '---------------------------------------------------------------------------qq空间访问次数查询
