@@ -21,7 +21,7 @@ Public Class L_QQ相关
         ''' <summary>
         ''' 存放QQ号码
         ''' </summary>
-        Dim 号码 As Integer
+        Dim 号码 As Long
         ''' <summary>
         ''' QQ昵称
         ''' </summary>
@@ -33,14 +33,14 @@ Public Class L_QQ相关
     End Structure
     Dim List2 As New ListBox
         Dim List1 As New ListBox
-    Private Function 提取QQ号码(ByVal Dzhi As Integer) As Integer
+    Private Function 提取QQ号码(ByVal Dzhi As Integer) As Long
 
-        Dim QQ号码 As Integer = 0
+        Dim QQ号码 As Long = 0
 
 
         ' The account number is stored little-endian at offsets 7 to 10. Bytes 01 02 03 04 become
-        ' "&H04030201".
-        QQ号码 = Val("&H" & Hex(D(Dzhi + 10)).PadLeft(2, "0"c) & Hex(D(Dzhi + 9)).PadLeft(2, "0"c) & Hex(D(Dzhi + 8)).PadLeft(2, "0"c) & Hex(D(Dzhi + 7)).PadLeft(2, "0"c))
+        ' "&H04030201", read as unsigned.
+        QQ号码 = CLng("&H" & Hex(D(Dzhi + 10)).PadLeft(2, "0"c) & Hex(D(Dzhi + 9)).PadLeft(2, "0"c) & Hex(D(Dzhi + 8)).PadLeft(2, "0"c) & Hex(D(Dzhi + 7)).PadLeft(2, "0"c))
 
 
         Return QQ号码
@@ -103,7 +103,7 @@ Public Class L_QQ相关
             For j = 0 To List1.Items.Count - 1
 
 
-                返回(j).号码 = CInt(List1.Items.Item(j).ToString)
+                返回(j).号码 = CLng(List1.Items.Item(j).ToString)
                 返回(j).昵称 = List2.Items.Item(j).ToString
 
             Next
