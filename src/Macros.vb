@@ -350,22 +350,21 @@ Public Class 枚举
         射手座 = 9
     End Enum
     ''' <summary>
-    ''' Every member is 0, so the value cannot tell the signs apart. Converting 0 to text gives one
-    ''' of these names, and which one is not fixed. Any other number has no member at all.
+    ''' 0 to 11 in the order listed, from 魔羯座 to 射手座.
     ''' </summary>
     Public Enum Q吧星座 As Integer
         魔羯座 = 0
-        水瓶座 = 0
-        双鱼座 = 0
-        白羊座 = 0
-        金牛座 = 0
-        双子座 = 0
-        巨蟹座 = 0
-        狮子座 = 0
-        处女座 = 0
-        天秤座 = 0
-        天蝎座 = 0
-        射手座 = 0
+        水瓶座 = 1
+        双鱼座 = 2
+        白羊座 = 3
+        金牛座 = 4
+        双子座 = 5
+        巨蟹座 = 6
+        狮子座 = 7
+        处女座 = 8
+        天秤座 = 9
+        天蝎座 = 10
+        射手座 = 11
     End Enum
     ''' <summary>
     ''' 0 is 保密, which is also the value of an unassigned variable of this type.
