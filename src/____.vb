@@ -134,8 +134,9 @@ Partial Public Class 资料_直查
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         ' Val reads only the leading numeric part of the text and gives 0 when there is none, so
-        ' "12345abc" becomes 12345 and an empty box becomes 0. CLng then rounds any fraction.
-        S_查询(CLng(Val(QQ录入.Text)))
+        ' "12345abc" becomes 12345 and an empty box becomes 0. CLng then rounds any fraction. The
+        ' text is the box's, read on the UI thread and handed on by 启动异步操作.
+        S_查询(CLng(Val(e.Argument)))
     End Sub
 
     ''' <summary>
@@ -167,7 +168,7 @@ Partial Public Class 资料_直查
             Exit Sub
         Else
             CheckForIllegalCrossThreadCalls = False
-            BackgroundWorker1.RunWorkerAsync()
+            BackgroundWorker1.RunWorkerAsync(QQ录入.Text)
         End If
     End Sub
 
