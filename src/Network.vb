@@ -55,6 +55,15 @@ Namespace WELVOTIA.模块
         End Function
 
         ''' <summary>
+        ''' The name of the member of 类型 whose number 文本 holds; Nothing when 文本 is no number or no
+        ''' member has it.
+        ''' </summary>
+        Public Function 枚举名(ByVal 类型 As Type, ByVal 文本 As String) As String
+            If Not IsNumeric(文本) Then Return Nothing
+            Return [Enum].GetName(类型, CInt(文本))
+        End Function
+
+        ''' <summary>
         ''' Empties every TextBox that sits in a container of 控件 (its tab pages and group boxes). A
         ''' TextBox placed on 控件 itself, such as the number box, keeps its text.
         ''' </summary>

@@ -185,14 +185,11 @@ Partial Public Class 资料_直查
                         Me.TextBox7.Text = 修正CDATA(doc.GetElementsByTagName("province")(0).InnerText)
                         Me.TextBox8.Text = 修正CDATA(doc.GetElementsByTagName("spacename")(0).InnerText)
                         Me.TextBox9.Text = 修正CDATA(doc.GetElementsByTagName("desc")(0).InnerText)
-                        ' An empty or non-numeric field leaves the box empty. Enum.GetName returns
-                        ' Nothing for a number that has no member, which does the same.
-                        Dim 婚否码 As String = 修正CDATA(doc.GetElementsByTagName("marriage")(0).InnerText)
-                        Dim 星座码 As String = 修正CDATA(doc.GetElementsByTagName("astro")(0).InnerText)
-                        Dim 血型码 As String = 修正CDATA(doc.GetElementsByTagName("bloodtype")(0).InnerText)
-                        If IsNumeric(婚否码) Then Me.TextBox10.Text = [Enum].GetName(GetType(枚举.空间婚否), CInt(婚否码))
-                        If IsNumeric(星座码) Then Me.TextBox11.Text = [Enum].GetName(GetType(枚举.空间星座), CInt(星座码))
-                        If IsNumeric(血型码) Then Me.TextBox12.Text = [Enum].GetName(GetType(枚举.空间血型), CInt(血型码))
+                        ' An empty or non-numeric field, or a number that has no member, leaves the
+                        ' box empty.
+                        Me.TextBox10.Text = 枚举名(GetType(枚举.空间婚否), 修正CDATA(doc.GetElementsByTagName("marriage")(0).InnerText))
+                        Me.TextBox11.Text = 枚举名(GetType(枚举.空间星座), 修正CDATA(doc.GetElementsByTagName("astro")(0).InnerText))
+                        Me.TextBox12.Text = 枚举名(GetType(枚举.空间血型), 修正CDATA(doc.GetElementsByTagName("bloodtype")(0).InnerText))
                     End If
                 End If
                 '---------------------------------------------------------------------------qq空间访问次数查询
@@ -437,12 +434,9 @@ Partial Public Class 资料_直查
                     Me.TextBox22.Text = 读取网内(网页代码, "年　　龄：</td>", "</td>", 33, 0, True)     '年龄
                     ' Text that is not a number, such as the error text when the page lacks the
                     ' script call, leaves the box empty. So does an undefined number.
-                    Dim 星座码 As String = 读取网内(网页代码, "GetStar(", ");", 1, 0, True)
-                    Dim 城市码 As String = 读取网内(网页代码, "GetCityName(", ");", 1, 0, True)
-                    Dim 感情码 As String = 读取网内(网页代码, "GetFeelingStatus(", ");", 1, 0, True)
-                    If IsNumeric(星座码) Then Me.TextBox23.Text = [Enum].GetName(GetType(枚举.论坛星座), CInt(星座码)) '星座
-                    If IsNumeric(城市码) Then Me.TextBox24.Text = [Enum].GetName(GetType(枚举.城市), CInt(城市码))          '城市
-                    If IsNumeric(感情码) Then Me.TextBox25.Text = [Enum].GetName(GetType(枚举.感情), CInt(感情码))          '感情
+                    Me.TextBox23.Text = 枚举名(GetType(枚举.论坛星座), 读取网内(网页代码, "GetStar(", ");", 1, 0, True)) '星座
+                    Me.TextBox24.Text = 枚举名(GetType(枚举.城市), 读取网内(网页代码, "GetCityName(", ");", 1, 0, True))          '城市
+                    Me.TextBox25.Text = 枚举名(GetType(枚举.感情), 读取网内(网页代码, "GetFeelingStatus(", ");", 1, 0, True))          '感情
                     Me.TextBox26.Text = 读取网内(网页代码, "职　　业：</td>", "</td>", 44, 0, True)        '职业
                     Me.TextBox27.Text = 读取网内(网页代码, "论坛生日：", "</td>", 1, 0, True)         '论坛生日
                     Me.TextBox28.Text = 读取网内(网页代码, "上次登陆：", "</td>", 1, 0, True)         '上次登陆
