@@ -17,7 +17,7 @@ Partial Public Class 资料_直查
                 Return 1
             Else
                 ' Every address and label below is built from this field, not from the parameter.
-                QQ号码 = QQ   '
+                QQ号码 = QQ
             End If
             '------------------------------------------------判断文本框1是否为空 结束
             '页面载入（这里是查询过程）
@@ -204,7 +204,7 @@ Partial Public Class 资料_直查
                         For i As Integer = 0 To (doc.Length - 1)
                             ' This keeps the text after the first colon, so "vip:1" becomes "1". A
                             ' piece with no colon throws.
-                            doc(i) = doc(i).Split(":")(1).ToString
+                            doc(i) = doc(i).Split(":")(1)
                         Next
                         '  0:vuvkey,1:pvuv_data}pvuv_da,2:man,3:child,4:gm,5:army,6:vip,7:green,8:higreen,9:used_page,10:uin
                         Me.TextBox13.Text = doc(1)
@@ -230,7 +230,7 @@ Partial Public Class 资料_直查
                         Dim doc As New System.Xml.XmlDocument()
                         doc.Load(url)
                         If doc.InnerXml.Contains("no right") Then
-                            Dim itm As ListViewItem = .Items.Add("访问受限")
+                            .Items.Add("访问受限")
                         Else
                             Dim 号码s As Xml.XmlNodeList = doc.GetElementsByTagName("uin")
                             Dim 昵称s As Xml.XmlNodeList = doc.GetElementsByTagName("spacename")
@@ -262,7 +262,7 @@ Partial Public Class 资料_直查
                         ' included. Only a reply with an empty caller element counts as
                         ' restricted.
                         If ss.Contains("<?xml version=""1.0"" encoding=""gb2312""?><rss><caller></caller></rss>") Then
-                            Dim itm As ListViewItem = ListView4.Items.Add("访问受限")
+                            .Items.Add("访问受限")
                         Else
                             Dim 号码s As Xml.XmlNodeList = doc.GetElementsByTagName("entry")
                             Dim 昵称s As Xml.XmlNodeList = doc.GetElementsByTagName("name")
@@ -291,8 +291,6 @@ Partial Public Class 资料_直查
                         .Columns.Add("号码", 70)
                         .Columns.Add("礼物名称", 100)
                         .Columns.Add("昵称", 100)
-                        Dim 号码s As New List(Of String)
-                        Dim 名称s As New List(Of String)
                         Dim recvceTxt As String = 获取网页代码(url)
                         ' Replies of 57 characters or fewer are left unparsed and add no rows.
                         If Len(recvceTxt) <= 57 Then
@@ -331,12 +329,8 @@ Partial Public Class 资料_直查
                         url = String.Format("http://b.qzone.qq.com/cgi-bin/blognew/blog_get_titlelist?uin={0}&vuin=0&property=GoRE&category=&numperpage={1}&sorttype=0&arch=0&pos=0&direct=1&r=0.8082843897968415", QQ号码, 1000)
                         Dim s1 As String = 获取网页代码(url)
                         If s1.Contains("您无权访问") Then
-                            Dim itm As ListViewItem = .Items.Add("访问受限")
+                            .Items.Add("访问受限")
                         Else
-                            Dim doc As New List(Of String)
-                            Dim doc1 As New List(Of String)
-                            Dim strsList2 As New List(Of String)
-                            Dim doc3 As New List(Of String)
                             Dim recvceTxt As String = 获取指定段中的字符串(s1, """titlelist"":[{", "}}", True)
                             ' When the extracted text contains "错误：字符串_前", no rows are added.
                             If recvceTxt.Contains("错误：字符串_前") Then
@@ -373,13 +367,12 @@ Partial Public Class 资料_直查
                         .Columns.Add("时间", 100)
                         .Columns.Add("内容", 200)
                         Dim Url1 As String
-                        Dim i1 As Integer = 1000
-                        Url1 = String.Format("http://m.qzone.qq.com/cgi-bin/new/msgb_page.cgi?uin={0}&archive=0&start=1&num={1}", QQ号码, i1)
+                        Url1 = String.Format("http://m.qzone.qq.com/cgi-bin/new/msgb_page.cgi?uin={0}&archive=0&start=1&num={1}", QQ号码, 1000)
                         Dim doc As New System.Xml.XmlDocument()
                         doc.Load(Url1)
                         Dim ss As String = doc.InnerXml
                         If ss.Contains("您无权访问") Then
-                            Dim itm As ListViewItem = .Items.Add("访问受限")
+                            .Items.Add("访问受限")
                         Else
                             Dim 昵称s As Xml.XmlNodeList = doc.GetElementsByTagName("author")
                             Dim 时间s As Xml.XmlNodeList = doc.GetElementsByTagName("item")
@@ -483,9 +476,9 @@ Partial Public Class 资料_直查
                     ' than five pieces, such as one without statistics, leaves the three boxes empty.
                     Dim 文章数() As String = 获取指定段中的字符串(页面, ":[{", "}]}", True).Split(",")
                     If 文章数.Length > 4 Then
-                        Me.TextBox49.Text = 文章数(1).Split(":")(1).ToString        '精华数
-                        Me.TextBox50.Text = 文章数(3).Split(":")(1).ToString        '发帖数
-                        Me.TextBox51.Text = 文章数(4).Split(":")(1).ToString        '回复数
+                        Me.TextBox49.Text = 文章数(1).Split(":")(1)        '精华数
+                        Me.TextBox50.Text = 文章数(3).Split(":")(1)        '发帖数
+                        Me.TextBox51.Text = 文章数(4).Split(":")(1)        '回复数
                     End If
 
                 End If
