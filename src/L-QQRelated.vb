@@ -35,26 +35,19 @@ Public Class L_QQ相关
         Dim List1 As New ListBox
     Private Function 提取QQ号码(ByVal Dzhi As Integer) As Long
 
-        Dim QQ号码 As Long = 0
-
-
         ' The account number is stored little-endian at offsets 7 to 10. Bytes 01 02 03 04 become
         ' "&H04030201", read as unsigned.
-        QQ号码 = CLng("&H" & Hex(D(Dzhi + 10)).PadLeft(2, "0"c) & Hex(D(Dzhi + 9)).PadLeft(2, "0"c) & Hex(D(Dzhi + 8)).PadLeft(2, "0"c) & Hex(D(Dzhi + 7)).PadLeft(2, "0"c))
-
-
-        Return QQ号码
+        Return CLng("&H" & Hex(D(Dzhi + 10)).PadLeft(2, "0"c) & Hex(D(Dzhi + 9)).PadLeft(2, "0"c) & Hex(D(Dzhi + 8)).PadLeft(2, "0"c) & Hex(D(Dzhi + 7)).PadLeft(2, "0"c))
     End Function
     Private Function 提取QQ昵称(ByVal Dzhi As Integer) As String
 
-        Dim 返回 As String = ""
         Dim i, k As Short
         Dim R() As Byte
 
 
         k = D(Dzhi + 18)
         ' A length outside 1 to 14 yields an empty nickname.
-        If k < 1 Or k > 14 Then Return 返回  '昵称不大于14个字节
+        If k < 1 Or k > 14 Then Return ""  '昵称不大于14个字节
 
         ReDim R(k - 1)
         For i = 0 To k - 1
@@ -63,9 +56,7 @@ Public Class L_QQ相关
             R(i) = D(Dzhi + i + 22) Xor (255 - k)
         Next
 
-        返回 = System.Text.Encoding.Default.GetString(R)
-
-        Return 返回
+        Return System.Text.Encoding.Default.GetString(R)
 
     End Function
     Public Function 获取QQ昵称(ByVal dizhi) As QQ信息()
@@ -103,7 +94,7 @@ Public Class L_QQ相关
             For j = 0 To List1.Items.Count - 1
 
 
-                返回(j).号码 = CLng(List1.Items.Item(j).ToString)
+                返回(j).号码 = List1.Items(j)
                 返回(j).昵称 = List2.Items.Item(j).ToString
 
             Next
