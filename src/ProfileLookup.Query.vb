@@ -343,10 +343,10 @@ Partial Public Class 资料_直查
                                     ' Fields 0, 3, 6 and 7 are taken by comma position and keep
                                     ' their quotes. A title that contains a comma moves the later
                                     ' fields.
-                                    Dim strlist As ListViewItem = .Items.Add(strsList(t1).Split(",")(0).Split(":")(1))
-                                    strlist.SubItems.Add(strsList(t1).Split(",")(3).Split(":")(1))
-                                    strlist.SubItems.Add(strsList(t1).Split(",")(6).Split(":")(1))
-                                    strlist.SubItems.Add(strsList(t1).Split(",")(7).Split(":")(1))
+                                    Dim itm As ListViewItem = .Items.Add(strsList(t1).Split(",")(0).Split(":")(1))
+                                    itm.SubItems.Add(strsList(t1).Split(",")(3).Split(":")(1))
+                                    itm.SubItems.Add(strsList(t1).Split(",")(6).Split(":")(1))
+                                    itm.SubItems.Add(strsList(t1).Split(",")(7).Split(":")(1))
                                 Next
                             End If
                             ' The count is added only when access was not refused.
@@ -375,17 +375,17 @@ Partial Public Class 资料_直查
                             .Items.Add("访问受限")
                         Else
                             Dim 昵称s As Xml.XmlNodeList = doc.GetElementsByTagName("author")
-                            Dim 时间s As Xml.XmlNodeList = doc.GetElementsByTagName("item")
+                            Dim 条目s As Xml.XmlNodeList = doc.GetElementsByTagName("item")
                             Dim qq内容s As Xml.XmlNodeList = doc.GetElementsByTagName("title")
-                            Dim 时间ss As Xml.XmlNodeList = doc.GetElementsByTagName("pubDate")
+                            Dim 时间s As Xml.XmlNodeList = doc.GetElementsByTagName("pubDate")
                             ' The loop runs over item elements. Each item also indexes the author
                             ' and pubDate lists at the same position.
-                            For t1 As Integer = 0 To 时间s.Count - 1
-                                Dim itm As ListViewItem = .Items.Add(时间s(t1).Attributes.GetNamedItem("uin").InnerText)
+                            For t1 As Integer = 0 To 条目s.Count - 1
+                                Dim itm As ListViewItem = .Items.Add(条目s(t1).Attributes.GetNamedItem("uin").InnerText)
                                 itm.SubItems.Add(修正CDATA(昵称s(t1).InnerText))
                                 ' CDate parses with the current culture and throws on an
                                 ' unreadable date. Adding 8 hours turns a 04:00 value into 12:00.
-                                Dim rtime As Date = CDate(修正CDATA(时间ss(t1).InnerText))
+                                Dim rtime As Date = CDate(修正CDATA(时间s(t1).InnerText))
                                 rtime = rtime.AddHours(8)
                                 itm.SubItems.Add(rtime.ToString)
                                 ' Titles are read one position ahead of items, so the first title
@@ -458,9 +458,9 @@ Partial Public Class 资料_直查
                 Me.Label1.Text = String.Format("目标：""{0}""  正在查询→Q吧用户资料", QQ号码)
                 '-------------------------------------------------------------页面载入
                 If True Then
-                    Dim 论坛资料url As String = String.Format("http://user.qbar.qq.com/{0}", QQ号码)
+                    Dim Q吧资料url As String = String.Format("http://user.qbar.qq.com/{0}", QQ号码)
                     ' This page is decoded as UTF-8.
-                    Dim 网页代码 As String = 获取网页代码(论坛资料url, System.Text.Encoding.UTF8)
+                    Dim 网页代码 As String = 获取网页代码(Q吧资料url, System.Text.Encoding.UTF8)
                     Me.TextBox31.Text = 读取网内(网页代码, "<h3><strong>", "<span>(", 1, 0, True)         '昵称
                     Me.TextBox44.Text = 读取网内(网页代码, "<dl><dt>性　　别：</dt><dd>", "</dd>", 1, 0, True)         '性别
                     Me.TextBox45.Text = 读取网内(网页代码, "<dt>生　　日：</dt><dd>", "</dd>", 1, 0, True)         '生日
